@@ -49,6 +49,7 @@ Public Class Soft
         MU = (1.6 * 10 ^ (-5)) * CNDY
         ' constants must run before Salinity, which corrects the PK values that constants sets.
         Call constants()
+        If T <= 0 Or T > 50 Then Exit Sub
         Call Salinity()
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
