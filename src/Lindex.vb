@@ -126,6 +126,8 @@ Public Class Lindex
                         ' Ct is not changed below. Both dose loops keep total carbonate at this
                         ' value and only change alkalinity, calcium and pH.
                         Ct = (ALK - OH + H) / (A1 + (2 * A2)) 'basically Ct<-((Tot alk)-OH+H)/(A1+2A2)
+                        ' Hydroxide at or above the alkalinity leaves no carbonate, and the dose loops would not end.
+                        If Ct <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
                         hco3 = A1 * Ct
 
                         'calculate p(hco3) to facilitate calculation of phs
@@ -148,7 +150,7 @@ Public Class Lindex
                         INC = 1
                         I = 0
                         Do
-                            ALK = ALK + 0.0000259 * INC 'alkalinity added for every 1 mg/l Ca(OH)2
+                            ALK = ALK + 0.000027 * INC 'alkalinity added for every 1 mg/l Ca(OH)2
                             Ca = Ca + 0.000013499 * INC '1 mg/l Ca(OH)2 = 0.000013499 mol/l
                             I = I + 1
 
@@ -186,6 +188,8 @@ Public Class Lindex
                         testalk = ALK
                         INC = 1
                         I = 0
+                        ' NaOH adds neither calcium nor carbonate, so CAI * A2 * Ct below never passes CAI * Ct.
+                        If CAI * Ct <= ks Then MessageBox.Show("NaOH alone cannot stabilise this water") : Exit Sub
 
                         Do
                             ' 1 mg/l NaOH is 1/40000 mol/L, which is one equivalent of alkalinity.

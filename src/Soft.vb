@@ -215,6 +215,8 @@ Public Class Soft
             hco3 = A1 * Ct
             phco3 = -(0.4343) * (Math.Log(hco3))
 
+            ' NaOH adds no calcium, so each trial from the raw water has its raw calcium.
+            pca = -(0.4343) * (Math.Log(CAI))
             phs = PK2 - PKS + pca + phco3
             ' A negative index means the water is not yet oversaturated, so the dose is raised
             ' again.
@@ -248,6 +250,8 @@ Public Class Soft
             'carbonic acid check
             hco3 = A1 * Ct
             phco3 = -(0.4343) * (Math.Log(hco3))
+            ' The raw calcium plus the calcium that the lime brings in.
+            pca = -(0.4343) * (Math.Log(CAI + 0.5 * FACT * DOSE))
             phs = PK2 - PKS + pca + phco3
             li = PH - phs
         Loop While (li < 0) 'calculate 'li' for caOH2

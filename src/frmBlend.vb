@@ -72,6 +72,8 @@ Public Class frmBlend
         ' Total carbonate is derived from alkalinity at the source's own pH, using the bicarbonate
         ' and carbonate fractions just computed.
         CTA = (AlkA - OH + H) / (A1 + (2 * A2))
+        ' Hydroxide at or above the alkalinity leaves no carbonate to blend.
+        If CTA <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
 
 
         ' Calculate parameters for water B
@@ -85,6 +87,7 @@ Public Class frmBlend
         A2 = F2 / (1 + F1 + F2)
 
         CtB = (AlkB - OH + H) / (A1 + (2 * A2))
+        If CtB <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
 
         ' Total carbonate mixes by volume like the other totals, but pH does not, so the blend pH
         ' is searched for below rather than averaged. With BR = 3, Ct = (3*CtA + CtB)/4.

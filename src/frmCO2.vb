@@ -41,6 +41,7 @@ Public Class frmCO2
         A2 = F2 / (1 + F1 + F2)
         ' Total carbonate comes from the charge balance ALK = Ct(A1 + 2A2) + OH - H.
         Ct = (ALK - OH + H) / (A1 + 2 * A2)
+        If Ct <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
         hco3 = A1 * Ct
         phco3 = -0.4343 * Math.Log(hco3)
 
@@ -100,6 +101,7 @@ Public Class frmCO2
         A1 = F1 / (1 + F1 + F2)
         A2 = F2 / (1 + F1 + F2)
         Ct = (ALK - OH + H) / (A1 + 2 * A2)
+        If Ct <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
         hco3 = A1 * Ct
         phco3 = -0.4343 * Math.Log(hco3)
 

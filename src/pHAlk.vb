@@ -97,6 +97,8 @@ Public Class pHAlk
                         A2 = F2 / (1 + (F1) + (F2))
                         'using Alk to estimate DIC
                         Ct = (ALK - OH + H) / (A1 + 2 * A2)
+                        ' Hydroxide at or above the alkalinity leaves no carbonate to work with.
+                        If Ct <= 0 Then MessageBox.Show("INSUFFICIENT ALKALINITY") : Exit Sub
                         ' testalk starts at the pre-dose alkalinity. Because DOS > 0, it differs
                         ' from the adjusted ALK, so the solution loop always runs at least once.
                         testalk = ALK
@@ -152,7 +154,9 @@ Public Class pHAlk
                         If (rdbCaOH2.Checked) Then
                             lblPostDose.Text = "Parameter values post-dosing with Ca(OH)2"
                             'dose includes dissociation of CO3 to HCO3
-                            Ca = InputBox("Enter water hardness (mg/l CaCO3)", , , -1, -1)
+                            Ca = Val(InputBox("Enter water hardness (mg/l CaCO3)", , , -1, -1))
+                            ' Cancel gives blank text, which Val turns into 0.
+                            If Ca <= 0 Then MessageBox.Show("Enter positive hardness value") : Exit Sub
                             ' 150 mg/l as CaCO3 gives 0.0015 mol/l.
                             Ca = Ca / 100000 'Ca reported as mg/l as CaCo3; convert to gmol/l
                             ALK = ALK + (0.000027 * DOS)

@@ -81,6 +81,13 @@ Public Class CalculatorTests
             AssertRejects(f.Calc1, f.PreAlk, "none", "Enter positive value for alkalinity", f.PostpH)
             AssertRejects(f.Calc1, f.Temp, "0", "Enter positive Temp value", f.PostpH)
             AssertRejects(f.Calc1, f.Temp, "60", "Temp value must be in range 1-50 deg C", f.PostpH)
+            ' At pH 12.5 the hydroxide alone is more than 200 mg/l of alkalinity.
+            AssertRejects(f.Calc1, f.PrepH, "12.5", "INSUFFICIENT ALKALINITY", f.PostpH)
+            ' Cancel, like a blank or non-numeric hardness, gives no number.
+            f.rdbCaOH2.Checked = True
+            Dim before = f.PostpH.Text
+            Assert.Equal("Enter positive hardness value", Answer(Sub() f.Calc1.PerformClick(), "").Last())
+            Assert.Equal(before, f.PostpH.Text)
         End Using
     End Sub
 
@@ -95,6 +102,10 @@ Public Class CalculatorTests
             f.btnCopy.PerformClick()
             Assert.Contains("Langelier Index   " & vbTab & "-0.50" & vbCr & "Stabilising Ca(OH)2 dose (mg/l)" & vbTab & "21.0" & vbCr &
                             "Stabilising NaOH dose (mg/l)" & vbTab & "24.0", Clipboard.GetText())
+            ' In a soft water NaOH, which adds no calcium, cannot reach saturation, but lime can.
+            f.PreAlk.Text = "5" : f.PreCa.Text = "5" : f.PreConduct.Text = "100"
+            Assert.Equal({"NaOH alone cannot stabilise this water"}, Answer(Sub() f.btnCalc.PerformClick()))
+            Assert.Equal({"-3.70", "7.0", ""}, {f.LanInd.Text, f.Lime.Text, f.NaOH.Text})
         End Using
     End Sub
 
@@ -122,6 +133,7 @@ Public Class CalculatorTests
             AssertRejects(f.btnCalc, f.Temp, "-1", "Enter positive Temp value", f.Lime)
             AssertRejects(f.btnCalc, f.Temp, "51", "Temp value must be in range 1-50 deg C", f.Lime)
             AssertRejects(f.btnCalc, f.PreCa, "0", "Enter positive hardness value", f.LanInd)
+            AssertRejects(f.btnCalc, f.PrepH, "12.5", "INSUFFICIENT ALKALINITY", f.LanInd)
         End Using
     End Sub
 
@@ -136,6 +148,14 @@ Public Class CalculatorTests
             Assert.Equal({"162.00", "8.24", "80.21", "Selected alkali: Ca(OH)2"}, {f.txtAlkali.Text, f.TxtPostpH.Text, f.TxtPostAlk.Text, f.heading.Text})
             f.btnCopy.PerformClick()
             Assert.Contains("Selected alkali: Ca(OH)2" & vbCr & "Alkali dose (mg/l)" & vbTab & "162.00" & vbCr, Clipboard.GetText())
+            ' Nothing precipitates below saturation, so even a target above the raw hardness takes
+            ' the dose that brings the water to saturation, less for lime, which brings calcium.
+            f.txtPostCa.Text = "250"
+            f.btnCalc.PerformClick()
+            Assert.Equal({"21.00", "7.39"}, {f.txtAlkali.Text, f.TxtPostpH.Text})
+            f.RdbNaOH.Checked = True
+            f.btnCalc.PerformClick()
+            Assert.Equal({"24.00", "7.44"}, {f.txtAlkali.Text, f.TxtPostpH.Text})
         End Using
     End Sub
 
@@ -183,10 +203,12 @@ Public Class CalculatorTests
             AssertRejects(f.btnCalc1, f.txtPreCa, "0", "Enter positive hardness value", f.txtPreCO2)
             AssertRejects(f.btnCalc1, f.txtTemp, "0", "Enter positive Temp value", f.txtPreCO2)
             AssertRejects(f.btnCalc1, f.txtTemp, "55", "Temp value must be in range 1-50 deg C", f.txtPreCO2)
+            AssertRejects(f.btnCalc1, f.txtPrepH, "12.5", "INSUFFICIENT ALKALINITY", f.txtPreCO2)
             f.txtPostCO2.Text = "20"
             f.btnCalc2.PerformClick()
             AssertRejects(f.btnCalc2, f.txtPostCO2, "0.5", "Target CO2 must exceed saturation value", f.txtPostpH)
             AssertRejects(f.btnCalc2, f.txtPostCO2, "50", "Target CO2 must be less than existing value", f.txtPostpH)
+            AssertRejects(f.btnCalc2, f.txtPrepH, "12.5", "INSUFFICIENT ALKALINITY", f.txtPostpH)
         End Using
     End Sub
 
@@ -240,6 +262,7 @@ Public Class CalculatorTests
                 AssertRejects(f.btnCalcBW, water.Item3, "", "Enter positive value for alkalinity", f.TxtpH)
                 AssertRejects(f.btnCalcBW, water.Item4, "0", "Enter positive hardness value", f.TxtpH)
                 AssertRejects(f.btnCalcBW, water.Item5, "51", "Enter Temp in range 2-50 deg C", f.TxtpH)
+                AssertRejects(f.btnCalcBW, water.Item2, "12.5", "INSUFFICIENT ALKALINITY", f.TxtpH)
             Next
             AssertRejects(f.btnCalcBW, f.TxtBR, "", "Enter positive blending ratio value", f.TxtpH)
             AssertRejects(f.btnCalcBW, f.TxtBR, "-1", "Enter positive blending ratio value", f.TxtpH)

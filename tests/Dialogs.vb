@@ -20,10 +20,17 @@ Module Dialogs
                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                 Next
             End Sub
+        ' A click that never returns is stopped, so that it fails its test and not the whole run.
+        Dim caller = Threading.Thread.CurrentThread
+        Dim watchdog As New Threading.Timer(Sub() caller.Abort(), Nothing, 30000, Threading.Timeout.Infinite)
         timer.Start()
         Try
             click()
+        Catch ex As Threading.ThreadAbortException
+            Threading.Thread.ResetAbort()
+            Throw New TimeoutException("The click did not return")
         Finally
+            watchdog.Dispose()
             timer.Dispose()
         End Try
         Return shown
