@@ -33,7 +33,7 @@ Public Class Lindex
     Dim Ct As Double 'Ct means total carbonate
     Dim ALK, ALKI As Double
 
-    Private Sub LIndex_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Lindex_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub
@@ -224,7 +224,7 @@ Public Class Lindex
     ''' <summary>
     ''' Closes this form, then shows frmBegin.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.Close()
         frmBegin.Show()
     End Sub
