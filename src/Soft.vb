@@ -1,6 +1,6 @@
 Public Class Soft
     Dim PK1, PK2, PKW, PKS, PKH As Double, I As Integer, k1, k2, ks, TT, T, Fdif, Ca, CAI, pca, phs, hco3, phco3, li, MU, CNDY, INC, testalk As Double
-    Dim dosant, prompt, FACT As String
+    Dim dosant, prompt As String, FACT As Double
     Dim DOSE, ACID, CTI, CO3, CAFIN, CO3I, H, OH, PH, PHI, F1, F2, A0, A1, A2, Ct, ALK, ALKI As Double
     Private Sub Soft_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
