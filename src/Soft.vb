@@ -67,7 +67,7 @@ Public Class Soft
         'carbonic acid check
         hco3 = A1 * Ct
         ' 0.4343 is 1/ln 10, turning the natural log into -log10.
-        phco3 = -(0.4343) * (Math.Log(hco3))
+        phco3 = -0.4343 * Math.Log(hco3)
 
         CTI = Ct
         ' This acidity equals 2*Ct - ALK, and removing one mole of CaCO3 takes one Ct and two
@@ -213,10 +213,10 @@ Public Class Soft
 
             'carbonic acid check
             hco3 = A1 * Ct
-            phco3 = -(0.4343) * (Math.Log(hco3))
+            phco3 = -0.4343 * Math.Log(hco3)
 
             ' NaOH adds no calcium, so each trial from the raw water has its raw calcium.
-            pca = -(0.4343) * (Math.Log(CAI))
+            pca = -0.4343 * Math.Log(CAI)
             phs = PK2 - PKS + pca + phco3
             ' A negative index means the water is not yet oversaturated, so the dose is raised
             ' again.
@@ -249,9 +249,9 @@ Public Class Soft
             Loop While Fdif < 0
             'carbonic acid check
             hco3 = A1 * Ct
-            phco3 = -(0.4343) * (Math.Log(hco3))
+            phco3 = -0.4343 * Math.Log(hco3)
             ' The raw calcium plus the calcium that the lime brings in.
-            pca = -(0.4343) * (Math.Log(CAI + 0.5 * FACT * DOSE))
+            pca = -0.4343 * Math.Log(CAI + 0.5 * FACT * DOSE)
             phs = PK2 - PKS + pca + phco3
             li = PH - phs
         Loop While (li < 0) 'calculate 'li' for caOH2

@@ -20,11 +20,11 @@ Public Class frmBlend
 
         pHA = Val(txtpHA.Text)
         If pHA <= 0 Or pHA > 14 Then MessageBox.Show("pH value must be in range 0 to 14") : Exit Sub
-        AlkA = Val(txtAlkA.Text) / (50000)
+        AlkA = Val(txtAlkA.Text) / 50000
         If AlkA <= 0 Then MessageBox.Show("Enter positive value for alkalinity") : Exit Sub
         ' Hardness in mg/l as CaCO3 becomes mol/l of Ca (100 g/mol), so 220 mg/l gives 0.0022
         ' mol/l.
-        CaA = Val(txtCaA.Text) / (100000)
+        CaA = Val(txtCaA.Text) / 100000
         If CaA <= 0 Then MessageBox.Show("Enter positive hardness value") : Exit Sub
         TempA = Val(txtTempA.Text)
         If TempA <= 0 Or TempA > 50 Then MessageBox.Show("Enter Temp in range 2-50 deg C") : Exit Sub
@@ -33,9 +33,9 @@ Public Class frmBlend
         If CNDYB <= 0 Then MessageBox.Show("Enter positive value for conductivity") : Exit Sub
         pHB = Val(TxtpHB.Text)
         If pHB <= 0 Or pHB > 14 Then MessageBox.Show("pH value must be in range 0 to 14") : Exit Sub
-        AlkB = Val(TxtAlkB.Text) / (50000)
+        AlkB = Val(TxtAlkB.Text) / 50000
         If AlkB <= 0 Then MessageBox.Show("Enter positive value for alkalinity") : Exit Sub
-        CaB = Val(TxtCaB.Text) / (100000)
+        CaB = Val(TxtCaB.Text) / 100000
         If CaB <= 0 Then MessageBox.Show("Enter positive hardness value") : Exit Sub
         TempB = Val(TxtTempB.Text)
         If TempB <= 0 Or TempB > 50 Then MessageBox.Show("Enter Temp in range 2-50 deg C") : Exit Sub

@@ -55,7 +55,7 @@ Public Class pHAlk
         CNDY = Val(PreConduct.Text)
         ' Val returns 0 for blank or non-numeric text, so such entries are rejected by the
         ' positive-value checks.
-        If CNDY <= (0) Then
+        If CNDY <= 0 Then
             MessageBox.Show("Enter positive value for conductivity")
         Else
             DOS = Val(Dose.Text)
@@ -92,9 +92,9 @@ Public Class pHAlk
                         F2 = 10 ^ (2 * PH - PK1 - PK2)
                         ' A0, A1 and A2 are the fractions of carbonate carbon present as CO2, HCO3
                         ' and CO3. They always sum to 1.
-                        A0 = 1 / (1 + (F1) + (F2))
-                        A1 = F1 / (1 + (F1) + (F2))
-                        A2 = F2 / (1 + (F1) + (F2))
+                        A0 = 1 / (1 + F1 + F2)
+                        A1 = F1 / (1 + F1 + F2)
+                        A2 = F2 / (1 + F1 + F2)
                         'using Alk to estimate DIC
                         Ct = (ALK - OH + H) / (A1 + 2 * A2)
                         ' Hydroxide at or above the alkalinity leaves no carbonate to work with.
@@ -213,9 +213,9 @@ Public Class pHAlk
             OH = 10 ^ (PH - PKW)
             F1 = 10 ^ (PH - PK1)
             F2 = 10 ^ (2 * PH - PK1 - PK2)
-            A0 = 1 / (1 + (F1) + (F2))
-            A1 = F1 / (1 + (F1) + (F2))
-            A2 = F2 / (1 + (F1) + (F2))
+            A0 = 1 / (1 + F1 + F2)
+            A1 = F1 / (1 + F1 + F2)
+            A2 = F2 / (1 + F1 + F2)
             testalk = Ct * (A1 + 2 * A2) + OH - H
         Loop
         'display post-dose values
@@ -238,9 +238,9 @@ Public Class pHAlk
             OH = 10 ^ (PH - PKW)
             F1 = 10 ^ (PH - PK1)
             F2 = 10 ^ (2 * PH - PK1 - PK2)
-            A0 = 1 / (1 + (F1) + (F2))
-            A1 = F1 / (1 + (F1) + (F2))
-            A2 = F2 / (1 + (F1) + (F2))
+            A0 = 1 / (1 + F1 + F2)
+            A1 = F1 / (1 + F1 + F2)
+            A2 = F2 / (1 + F1 + F2)
             testalk = Ct * (A1 + 2 * A2) + OH - H
         Loop
         'display post-dose values
@@ -261,9 +261,9 @@ Public Class pHAlk
             OH = 10 ^ (PH - PKW)
             F1 = 10 ^ (PH - PK1)
             F2 = 10 ^ (2 * PH - PK1 - PK2)
-            A0 = 1 / (1 + (F1) + (F2))
-            A1 = F1 / (1 + (F1) + (F2))
-            A2 = F2 / (1 + (F1) + (F2))
+            A0 = 1 / (1 + F1 + F2)
+            A1 = F1 / (1 + F1 + F2)
+            A2 = F2 / (1 + F1 + F2)
             testalk = Ct * (A1 + 2 * A2) + OH - H
         Loop
         'adjust for ppt
